@@ -8,16 +8,21 @@ Namespace System.Data.SqlServerCe
         Inherits SqliteConnection
 
         ''' <summary>Takes the Data Source of a SQL Server Compact connection string to the file it
-        ''' means (a file: URL or a path, either separator) and opens that file with SQLite.</summary>
+        ''' means (a path with either separator, with or without the file: prefix that CodeBase gives)
+        ''' and opens that file, which must exist, with SQLite.</summary>
         Public Overrides Property ConnectionString As String
             Get
                 Return MyBase.ConnectionString
             End Get
             Set(value As String)
+                If String.IsNullOrEmpty(value) Then ' as SqliteConnection's own constructor sets it
+                    MyBase.ConnectionString = value
+                    Return
+                End If
                 Dim given As New DbConnectionStringBuilder With {.ConnectionString = value}
                 Dim dataSource As String = CStr(given("Data Source")).Replace("\"c, "/"c)
                 If dataSource.StartsWith("file:", StringComparison.OrdinalIgnoreCase) Then
-                    dataSource = New Uri(dataSource).LocalPath
+                    dataSource = dataSource.Substring("file:".Length)
                 End If
                 MyBase.ConnectionString = New SqliteConnectionStringBuilder With {
                     .DataSource = dataSource, .Mode = SqliteOpenMode.ReadWrite}.ToString()
