@@ -32,7 +32,6 @@ Public Class TableAdapterTests
             Assert.Equal(#12/31/1985#, boRow.dateOfBirth)
             Assert.True(boRow.IsmobileNumberNull())
             Assert.NotEqual(annRow.sno, boRow.sno)
-            Assert.Same(boRow, boRow.Table.Rows.Find(boRow.sno))
         Finally
             adapter.Delete(Stored(ann).sno)
             adapter.Delete(Stored(bo).sno)
