@@ -2,10 +2,10 @@ Namespace BirthDayInfoDataSetUtil
 Public Class DesignerUtil
 
     Public Shared Function IsDesignTime() As Boolean
-        Dim fName As Reflection.Assembly = GetType(Integer).Assembly
-        If fName Is Nothing = False Then
+        Dim coreLibrary As Reflection.Assembly = GetType(Integer).Assembly
+        If coreLibrary Is Nothing = False Then
             ' ToUpper makes the suffix comparison ignore case.
-            If fName.FullName.ToUpper.EndsWith("B77A5C561934E089") = True Then
+            If coreLibrary.FullName.ToUpper.EndsWith("B77A5C561934E089") = True Then
                 Return True
             End If
         End If
@@ -17,9 +17,9 @@ Public Class DesignerUtil
     ''' suffix.
     ''' </summary>
     Public Shared Function IsRunTime() As Boolean
-        Dim fName As Reflection.Assembly = GetType(Integer).Assembly
-        If fName Is Nothing = False Then
-            If fName.FullName.ToUpper.EndsWith("969DB8053D3322AC") = True Then
+        Dim coreLibrary As Reflection.Assembly = GetType(Integer).Assembly
+        If coreLibrary Is Nothing = False Then
+            If coreLibrary.FullName.ToUpper.EndsWith("969DB8053D3322AC") = True Then
                 Return True
             End If
         End If
